@@ -36,7 +36,7 @@ Public Class frmMain
     Private Sub mnuFile_Print_Click(sender As Object, e As EventArgs) Handles mnuFile_PageSetup.Click, mnuFile_PrintPreview.Click, mnuFile_Print.Click
         ' Mono's print dialogs keep their controller on the document.
         printDocument1.PrintController = New Printing.StandardPrintController
-        Dim dialog As Object = If(sender Is mnuFile_PageSetup, New PageSetupDialog, If(sender Is mnuFile_Print, New PrintDialog, CObj(New PrintPreviewDialog)))
+        Dim dialog As Object = If(sender Is mnuFile_PageSetup, New PageSetupDialog, If(sender Is mnuFile_Print, New PrintDialog, New PrintPreviewDialog))
         dialog.Document = printDocument1
         If dialog.ShowDialog() = DialogResult.OK AndAlso sender Is mnuFile_Print Then printDocument1.Print()
         dialog.Dispose()
